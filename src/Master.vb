@@ -118,7 +118,7 @@ Public Class Master
     End Sub
     Sub PowerupSpawn_script()
         Dim pwr_x As New Random
-        Dim pwr_y As New Random
+        Dim pwr_y As New Random(pwr_x.Next())
         ' Next(max) returns 0 to max-1, which keeps the whole power-up inside the client area. A
         ' form smaller than the power-up makes max negative, and Next then throws.
         Powerup.Location = New Point(pwr_x.Next(ClientRectangle.Width - Powerup.Width), pwr_y.Next(ClientRectangle.Height - Powerup.Height))
