@@ -9,7 +9,7 @@ Public Class Master
     ''' tests all use rec1_player, taken before the move. A step can therefore enter a wall
     ''' rectangle, and the block only takes effect on the next press.
     ''' </summary>
-    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Master_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim rec1_player As New Rectangle
         rec1_player.Location = CharPlayer.Location
         rec1_player.Size = CharPlayer.Size

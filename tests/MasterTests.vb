@@ -6,7 +6,7 @@ Imports QUATAVO.My
 ''' </summary>
 Public Class MasterTests
 
-    ''' <summary>Master as a test drives it: OnKeyDown raises KeyDown, which Form1_KeyDown handles.</summary>
+    ''' <summary>Master as a test drives it: OnKeyDown raises KeyDown, which Master_KeyDown handles.</summary>
     Private Class PlayedMaster
         Inherits Master
         Sub Press(ByVal key As Keys)
